@@ -170,7 +170,11 @@ Public Class frmConnectDB
         TextBox1.Text = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\omegaDB.MDF;Integrated Security=True;Connect Timeout=30;User Instance=False"
         LockServerTextBox.Text = DecryptData(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\WelleTia\Products\SAM", "x.0", "PCSERVER"))
         Dim Connection As New SqlClient.SqlConnection
-        Connection.ConnectionString = SqlConnectionString
+        Try
+            Connection.ConnectionString = SqlConnectionString
+        Catch ex As ArgumentException
+            Exit Sub
+        End Try
         TextBox3.Text = Connection.DataSource
         TextBox4.Text = Connection.DataSource
         TextBox8.Text = Connection.Database
