@@ -33,6 +33,28 @@ Public Class DatabaseServerTests
     End Function
 
     <Fact>
+    Public Sub PicksTheDatabaseAndLogFilesWithTheFileDialog()
+        Directory.CreateDirectory(Folder)
+        Dim form As New frmAttachDatabase
+        form.Show()
+        For Each pick In {New With {.Button = form.btnDatabaseFile, .Box = form.DatabaseFileTextBox, .File = "omega.mdf"},
+                          New With {.Button = form.btnLogAddressFile, .Box = form.LogAddressFileTextBox, .File = "omega_log.ldf"}}
+            Dim picked = Path.Combine(Folder, pick.File)
+            File.WriteAllText(picked, "")
+            Answer(AddressOf pick.Button.PerformClick,
+                   Sub(dialog)
+                       ' The file name box is the dialog's one editable combo box.
+                       For Each box In dialog.Controls.OfType(Of ComboBox).Where(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                           box.Text = picked
+                       Next
+                       CType(dialog.AcceptButton, Button).PerformClick()
+                   End Sub)
+            Assert.Equal(picked, pick.Box.Text)
+        Next
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub AttachesAFileWithAQuoteInItsPathOnceAndDetachesItOnce()
         Dim attached = Attach("O'Brien.mdf")
         Assert.Equal("Database Attached ...", attached(0))

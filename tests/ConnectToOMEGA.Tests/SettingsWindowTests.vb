@@ -62,11 +62,13 @@ Public Class SettingsWindowTests
     End Sub
 
     <Fact>
-    Public Sub TestReportLooksForRptFactorInTheSavedFolder()
+    Public Sub BrowsedFolderIsSavedAndTestReportLooksForRptFactorInIt()
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
         Dim form = OpenSettings(forget:=True)
         form.ReportTextBox.Text = folder
+        Assert.Single(Answer(AddressOf form.btnBrowse.PerformClick, Sub(dialog) CType(dialog.AcceptButton, Button).PerformClick()))
+        Assert.Equal(folder, form.ReportTextBox.Text)
         Click(form.btnReportSave)
         Assert.Equal({"ارتباط فايل گزارشات برقرار نشد"}, Click(form.btnReportTest))
         File.WriteAllText(Path.Combine(folder, "rptFactor.rpt"), "")

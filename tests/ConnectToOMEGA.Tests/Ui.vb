@@ -21,9 +21,9 @@ Public Module Ui
         Return form
     End Function
 
-    ' Runs action; each modal window it opens is closed, and the text of a message box (or the
-    ' name of another window) is returned in order.
-    Public Function Answer(ByVal action As Action) As List(Of String)
+    ' Runs action; each modal window it opens is given to reply, or else closed, and the text of a
+    ' message box (or the name of another window) is returned in order.
+    Public Function Answer(ByVal action As Action, Optional ByVal reply As Action(Of Form) = Nothing) As List(Of String)
         Dim texts As New List(Of String)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
@@ -31,7 +31,7 @@ Public Module Ui
                                        If Not open.Modal Then Continue For
                                        Dim text = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                                        texts.Add(If(text Is Nothing, open.Name, CStr(text.GetValue(open))))
-                                       open.Close()
+                                       If reply Is Nothing Then open.Close() Else reply(open)
                                    Next
                                End Sub
         timer.Start()
