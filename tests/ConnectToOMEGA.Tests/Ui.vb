@@ -5,7 +5,6 @@
 ''' </summary>
 Public Module Ui
     Public Const Products As String = "HKEY_LOCAL_MACHINE\SOFTWARE\WelleTia\Products\SAM"
-    Public Const Reports As String = "HKEY_LOCAL_MACHINE\SOFTWARE\WelleTia\Reports\SAM"
 
     ' Opens the settings window; with forget, on an empty registry of the tests' own.
     Public Function OpenSettings(Optional ByVal forget As Boolean = False) As frmConnectDB
@@ -46,5 +45,4 @@ Public Module Ui
     Public Function Click(ByVal button As Button) As List(Of String)
         Return Answer(AddressOf button.PerformClick)
     End Function
-
 End Module
