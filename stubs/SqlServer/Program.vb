@@ -4,6 +4,7 @@
 ' memory while it runs. Any other batch gets an error.
 Module Program
     Private Const ServerName As String = "SQL Server stand-in"
+    Private ReadOnly ServerNameBytes As Byte() = Encoding.Unicode.GetBytes(ServerName)
     ' A string literal, N'...' or '...', in which a doubled quote stands for one.
     Private Const Literal As String = "N?'((?:[^']|'')*)'"
     Private ReadOnly Attached As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
@@ -89,13 +90,12 @@ Module Program
                 Return
             End If
         End SyncLock
-        Dim name = Encoding.Unicode.GetBytes(ServerName)
         w.Write(CByte(&HAD))
-        w.Write(CUShort(1 + 4 + 1 + name.Length + 4))
+        w.Write(CUShort(1 + 4 + 1 + ServerNameBytes.Length + 4))
         w.Write(CByte(1))
         w.Write(New Byte() {&H74, 0, 0, 4})
         w.Write(CByte(ServerName.Length))
-        w.Write(name)
+        w.Write(ServerNameBytes)
         w.Write(New Byte() {15, 0, 7, &HD0})
         WriteDone(w, 0)
     End Sub
@@ -129,16 +129,15 @@ Module Program
     ' ERROR token (class 16), then DONE with its error bit.
     Private Sub WriteError(ByVal w As BinaryWriter, ByVal number As Integer, ByVal text As String)
         Dim message = Encoding.Unicode.GetBytes(text)
-        Dim name = Encoding.Unicode.GetBytes(ServerName)
         w.Write(CByte(&HAA))
-        w.Write(CUShort(4 + 1 + 1 + 2 + message.Length + 1 + name.Length + 1 + 4))
+        w.Write(CUShort(4 + 1 + 1 + 2 + message.Length + 1 + ServerNameBytes.Length + 1 + 4))
         w.Write(number)
         w.Write(CByte(1))
         w.Write(CByte(16))
         w.Write(CUShort(text.Length))
         w.Write(message)
         w.Write(CByte(ServerName.Length))
-        w.Write(name)
+        w.Write(ServerNameBytes)
         w.Write(CByte(0))
         w.Write(1)
         WriteDone(w, 2)
