@@ -162,6 +162,7 @@ Public Class frmConnectDB
         If e.Control AndAlso e.KeyCode = Keys.F3 Then
             Dim AttachDB As New frmAttachDatabase
             AttachDB.ShowDialog()
+            AttachDB.Dispose()
         End If
     End Sub
 
