@@ -81,7 +81,17 @@ Public Class SettingsWindowTests
     Public Sub ControlF3OpensTheAttachWindowAndCloseClosesTheSettingsWindow()
         Dim form = OpenSettings(forget:=True)
         Dim press = Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {New KeyEventArgs(Keys.Control Or Keys.F3)})
-        Assert.Equal({"frmAttachDatabase"}, Answer(press))
+        Dim shown As New List(Of String)
+        ' The Attach window shows the server's error in a message box that it owns; once the window
+        ' is closed, collecting it must leave the program running.
+        Assert.Equal({"frmAttachDatabase"}, Answer(press, Sub(attach As frmAttachDatabase)
+                                                              attach.ServerNameTextBox.Text = "."
+                                                              shown = Click(attach.btnAttachDatabase)
+                                                              attach.Close()
+                                                          End Sub))
+        Assert.StartsWith("Unable to open the physical file", shown.Single())
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         form.btnClose.PerformClick()
         Assert.True(form.IsDisposed)
     End Sub

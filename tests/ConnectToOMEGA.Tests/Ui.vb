@@ -24,10 +24,11 @@ Public Module Ui
     ' message box (or the name of another window) is returned in order.
     Public Function Answer(ByVal action As Action, Optional ByVal reply As Action(Of Form) = Nothing) As List(Of String)
         Dim texts As New List(Of String)
+        Dim before = Application.OpenForms.Cast(Of Form).ToList()
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If Not open.Modal Then Continue For
+                                       If Not open.Modal OrElse before.Contains(open) Then Continue For
                                        Dim text = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                                        texts.Add(If(text Is Nothing, open.Name, CStr(text.GetValue(open))))
                                        If reply Is Nothing Then open.Close() Else reply(open)
