@@ -60,8 +60,8 @@ Public Class frmConnectDB
     Private Sub btnDeleteRegKeyes_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDeleteRegKeyes.Click
 
         Using rk As Microsoft.Win32.RegistryKey = My.Computer.Registry _
-                      .LocalMachine.OpenSubKey("Software")
-            rk.DeleteSubKey("GarveNix")
+                      .LocalMachine.OpenSubKey("Software", True)
+            rk.DeleteSubKey("WelleTia\Products\SAM")
         End Using
     End Sub
 
@@ -145,8 +145,8 @@ Public Class frmConnectDB
     Private Sub btnTestConnection_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnTestConnection.Click
 
         Dim conn As New SqlClient.SqlConnection
-        conn.ConnectionString = SqlConnectionString
         Try
+            conn.ConnectionString = SqlConnectionString
             conn.Open()
             If conn.State = ConnectionState.Open Then
                 MsgBox("ارتباط با پایگاه داده برقرار می باشد", MsgBoxStyle.Information, "")
@@ -154,6 +154,8 @@ Public Class frmConnectDB
                 MsgBox("ارتباط فعال نمی باشد لطفا کنترل نمائید.", MsgBoxStyle.Critical, "")
             End If
         Catch ex As SqlException
+            MsgBox(ex.Message)
+        Catch ex As ArgumentException
             MsgBox(ex.Message)
         End Try
     End Sub

@@ -67,6 +67,8 @@ Public Class DatabaseServerTests
     <Fact>
     Public Sub TestConnectionOpensMasterAndAttachedDatabasesAndShowsTheLoginErrorForOthers()
         Dim form = OpenSettings(forget:=True)
+        ' Nothing stored yet: the decrypt error text is no connection string.
+        Assert.StartsWith("Format of the initialization string", Click(form.btnTestConnection).Single())
         form.RadioButton2.Checked = True
         form.TextBox3.Text = "."
         Dim test = Function(database As String)

@@ -30,6 +30,9 @@ Public Class SettingsWindowTests
 
         form = OpenSettings()
         Assert.Equal({"DBHOST", "Sales", "DBHOST", "Sales"}, {form.TextBox3.Text, form.TextBox8.Text, form.TextBox4.Text, form.TextBox9.Text})
+        ' Remove Registery is hidden by the designer, so it is clicked through OnClick.
+        GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.btnDeleteRegKeyes, {EventArgs.Empty})
+        Assert.Null(Registry.GetValue(Products, "4.0", Nothing))
         form.Close()
     End Sub
 
