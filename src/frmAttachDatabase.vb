@@ -78,6 +78,7 @@ Public Class frmAttachDatabase
             CloseConnection()
             Return True
         Catch ex As Exception
+            CloseConnection()
             MsgBox(ex.Message)
             Return False
         End Try

@@ -27,8 +27,9 @@ Public Class frmConnectDB
     End Sub
 
     Private Sub btnCreateRegKey_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCreateRegKey.Click
-        Dim subkey = My.Computer.Registry.CurrentUser.CreateSubKey( _
-                      "HKEY_LOCAL_MACHINE\SOFTWARE\WelleTia\Products\SAM")
+        Dim subkey = My.Computer.Registry.LocalMachine.CreateSubKey( _
+                      "SOFTWARE\WelleTia\Products\SAM")
+        subkey.Close()
     End Sub
 
 
@@ -157,6 +158,8 @@ Public Class frmConnectDB
             MsgBox(ex.Message)
         Catch ex As ArgumentException
             MsgBox(ex.Message)
+        Finally
+            conn.Dispose()
         End Try
     End Sub
 
