@@ -187,11 +187,11 @@ Public Class frmConnectDB
         TextBox9.Text = Connection.Database
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\WelleTia\Products\SAM", "x.0", _
                      EncryptData(LockServerTextBox.Text))
     End Sub
