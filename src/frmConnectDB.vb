@@ -5,14 +5,14 @@ Imports TINYLib
 
 Public Class frmConnectDB
     Public ConnectType As Integer = 0
-    Private OLE32 As String = "Kernel32"
+    Private EncryptionPrefix As String = "Kernel32"
     Public SqlConnectionString As String
     Public Function EncryptData(ByVal Pass As String) As String
-        Return Convert.ToBase64String(System.Text.AsciiEncoding.UTF8.GetBytes(OLE32 & Pass))
+        Return Convert.ToBase64String(Encoding.UTF8.GetBytes(EncryptionPrefix & Pass))
     End Function
     Public Function DecryptData(ByVal Pass As String) As String
         Try
-            Return AsciiEncoding.UTF8.GetString(Convert.FromBase64String(Pass)).Remove(0, OLE32.Length)
+            Return Encoding.UTF8.GetString(Convert.FromBase64String(Pass)).Remove(0, EncryptionPrefix.Length)
         Catch ex As Exception
             Return "Error Decrypt Data ."
         End Try
