@@ -74,7 +74,7 @@ Public Class frmAttachDatabase
             OpenConnection()
             Dim cmd As New SqlCommand(sSql)
             cmd.Connection = cnSQL
-            Dim iAnz As Integer = cmd.ExecuteNonQuery
+            cmd.ExecuteNonQuery()
             CloseConnection()
             Return True
         Catch ex As Exception
